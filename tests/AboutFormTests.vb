@@ -1,5 +1,3 @@
-Imports ASCII及中文转UTF8工具
-
 Public Class AboutFormTests
     Private Shared ReadOnly Property Forms As Global.ASCII及中文转UTF8工具.My.MyProject.MyForms
         Get
