@@ -1,5 +1,5 @@
 Public Class AboutForm
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AboutForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Width / 4 is a Double, rounded when stored in Left: Left 100, Width 370 gives 192.5,
         ' stored as 192.
         Me.Left = MainWnd.Left + MainWnd.Width / 4
