@@ -11,9 +11,6 @@ Public Class AboutForm
         Label2.Text = APP_Website & vbCrLf
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-    End Sub
-
     Private Sub Label2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label2.Click
         ' 5 shows the opened window normally.
         ShellExecute(Me.Handle, "open", APP_Website, "", "", 5)
