@@ -30,8 +30,8 @@ Partial Class AboutForm
         Me.lbAppDate = New System.Windows.Forms.Label()
         Me.lbAppVer = New System.Windows.Forms.Label()
         Me.lbAppName = New System.Windows.Forms.Label()
-        Me.Label1 = New System.Windows.Forms.Label()
-        Me.Label2 = New System.Windows.Forms.Label()
+        Me.lbAppContact = New System.Windows.Forms.Label()
+        Me.lbAppWebsite = New System.Windows.Forms.Label()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -111,30 +111,30 @@ Partial Class AboutForm
         Me.lbAppName.TabIndex = 18
         Me.lbAppName.Text = "程序名"
         '
-        'Label1
+        'lbAppContact
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.Font = New System.Drawing.Font("宋体", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.Label1.ForeColor = System.Drawing.Color.Blue
-        Me.Label1.Location = New System.Drawing.Point(12, 80)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(35, 14)
-        Me.Label1.TabIndex = 26
-        Me.Label1.Text = "说明"
+        Me.lbAppContact.AutoSize = True
+        Me.lbAppContact.BackColor = System.Drawing.Color.Transparent
+        Me.lbAppContact.Font = New System.Drawing.Font("宋体", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.lbAppContact.ForeColor = System.Drawing.Color.Blue
+        Me.lbAppContact.Location = New System.Drawing.Point(12, 80)
+        Me.lbAppContact.Name = "lbAppContact"
+        Me.lbAppContact.Size = New System.Drawing.Size(35, 14)
+        Me.lbAppContact.TabIndex = 26
+        Me.lbAppContact.Text = "说明"
         '
-        'Label2
+        'lbAppWebsite
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.BackColor = System.Drawing.Color.Transparent
-        Me.Label2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Label2.Font = New System.Drawing.Font("宋体", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.Label2.ForeColor = System.Drawing.Color.Blue
-        Me.Label2.Location = New System.Drawing.Point(12, 130)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(35, 14)
-        Me.Label2.TabIndex = 27
-        Me.Label2.Text = "淘宝"
+        Me.lbAppWebsite.AutoSize = True
+        Me.lbAppWebsite.BackColor = System.Drawing.Color.Transparent
+        Me.lbAppWebsite.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lbAppWebsite.Font = New System.Drawing.Font("宋体", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.lbAppWebsite.ForeColor = System.Drawing.Color.Blue
+        Me.lbAppWebsite.Location = New System.Drawing.Point(12, 130)
+        Me.lbAppWebsite.Name = "lbAppWebsite"
+        Me.lbAppWebsite.Size = New System.Drawing.Size(35, 14)
+        Me.lbAppWebsite.TabIndex = 27
+        Me.lbAppWebsite.Text = "淘宝"
         '
         'AboutForm
         '
@@ -143,8 +143,8 @@ Partial Class AboutForm
         Me.BackColor = System.Drawing.Color.Teal
         Me.BackgroundImage = CType(resources.GetObject("$this.BackgroundImage"), System.Drawing.Image)
         Me.ClientSize = New System.Drawing.Size(370, 164)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lbAppWebsite)
+        Me.Controls.Add(Me.lbAppContact)
         Me.Controls.Add(Me.Label109)
         Me.Controls.Add(Me.Label108)
         Me.Controls.Add(Me.Label107)
@@ -169,6 +169,6 @@ Partial Class AboutForm
     Friend WithEvents lbAppDate As System.Windows.Forms.Label
     Friend WithEvents lbAppVer As System.Windows.Forms.Label
     Friend WithEvents lbAppName As System.Windows.Forms.Label
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lbAppContact As System.Windows.Forms.Label
+    Friend WithEvents lbAppWebsite As System.Windows.Forms.Label
 End Class

@@ -7,21 +7,21 @@ Public Class AboutForm
         lbAppName.Text = APP_NAME
         lbAppVer.Text = APP_VER
         lbAppDate.Text = APP_LAST_BUILD
-        Label1.Text = APP_MANUFACTOR & vbCrLf & APP_Contact_Info & vbCrLf
-        Label2.Text = APP_Website & vbCrLf
+        lbAppContact.Text = APP_MANUFACTOR & vbCrLf & APP_Contact_Info & vbCrLf
+        lbAppWebsite.Text = APP_Website & vbCrLf
     End Sub
 
-    Private Sub Label2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label2.Click
+    Private Sub lbAppWebsite_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbAppWebsite.Click
         ' 5 shows the opened window normally.
         ShellExecute(Me.Handle, "open", APP_Website, "", "", 5)
     End Sub
 
-    Private Sub Label2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label2.MouseLeave
-        Label2.ForeColor = Color.Blue
+    Private Sub lbAppWebsite_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbAppWebsite.MouseLeave
+        lbAppWebsite.ForeColor = Color.Blue
     End Sub
 
-    Private Sub Label2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label2.MouseMove
+    Private Sub lbAppWebsite_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbAppWebsite.MouseMove
         ' Set on each move; MouseLeave restores blue.
-        Label2.ForeColor = Color.Red
+        lbAppWebsite.ForeColor = Color.Red
     End Sub
 End Class

@@ -36,7 +36,7 @@ Public Class AboutFormTests
                           Assert.Equal(APP_NAME, about.lbAppName.Text)
                           Assert.Equal(APP_VER, about.lbAppVer.Text)
                           Assert.Equal(APP_LAST_BUILD, about.lbAppDate.Text)
-                          Assert.Equal(APP_MANUFACTOR & vbCrLf & APP_Contact_Info & vbCrLf, about.Label1.Text)
+                          Assert.Equal(APP_MANUFACTOR & vbCrLf & APP_Contact_Info & vbCrLf, about.lbAppContact.Text)
                       End Sub)
     End Sub
 
@@ -52,16 +52,16 @@ Public Class AboutFormTests
 
     <Fact>
     Public Sub WebAddressClickOpensThroughShell()
-        WithAboutOpen(Sub(about) Raise(about.Label2, "OnClick", EventArgs.Empty))
+        WithAboutOpen(Sub(about) Raise(about.lbAppWebsite, "OnClick", EventArgs.Empty))
     End Sub
 
     <Fact>
     Public Sub WebAddressTurnsRedUnderMouse()
         WithAboutOpen(Sub(about)
-                          Raise(about.Label2, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0))
-                          Assert.Equal(Color.Red, about.Label2.ForeColor)
-                          Raise(about.Label2, "OnMouseLeave", EventArgs.Empty)
-                          Assert.Equal(Color.Blue, about.Label2.ForeColor)
+                          Raise(about.lbAppWebsite, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0))
+                          Assert.Equal(Color.Red, about.lbAppWebsite.ForeColor)
+                          Raise(about.lbAppWebsite, "OnMouseLeave", EventArgs.Empty)
+                          Assert.Equal(Color.Blue, about.lbAppWebsite.ForeColor)
                       End Sub)
     End Sub
 End Class
