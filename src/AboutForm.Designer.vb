@@ -23,9 +23,9 @@ Partial Class AboutForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(AboutForm))
-        Me.Label109 = New System.Windows.Forms.Label()
-        Me.Label108 = New System.Windows.Forms.Label()
-        Me.Label107 = New System.Windows.Forms.Label()
+        Me.lbDateCaption = New System.Windows.Forms.Label()
+        Me.lbNameCaption = New System.Windows.Forms.Label()
+        Me.lbVerCaption = New System.Windows.Forms.Label()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.lbAppDate = New System.Windows.Forms.Label()
         Me.lbAppVer = New System.Windows.Forms.Label()
@@ -35,35 +35,35 @@ Partial Class AboutForm
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'Label109
+        'lbDateCaption
         '
-        Me.Label109.AutoSize = True
-        Me.Label109.BackColor = System.Drawing.Color.Transparent
-        Me.Label109.Location = New System.Drawing.Point(88, 58)
-        Me.Label109.Name = "Label109"
-        Me.Label109.Size = New System.Drawing.Size(29, 12)
-        Me.Label109.TabIndex = 25
-        Me.Label109.Text = "日期"
+        Me.lbDateCaption.AutoSize = True
+        Me.lbDateCaption.BackColor = System.Drawing.Color.Transparent
+        Me.lbDateCaption.Location = New System.Drawing.Point(88, 58)
+        Me.lbDateCaption.Name = "lbDateCaption"
+        Me.lbDateCaption.Size = New System.Drawing.Size(29, 12)
+        Me.lbDateCaption.TabIndex = 25
+        Me.lbDateCaption.Text = "日期"
         '
-        'Label108
+        'lbNameCaption
         '
-        Me.Label108.AutoSize = True
-        Me.Label108.BackColor = System.Drawing.Color.Transparent
-        Me.Label108.Location = New System.Drawing.Point(88, 12)
-        Me.Label108.Name = "Label108"
-        Me.Label108.Size = New System.Drawing.Size(29, 12)
-        Me.Label108.TabIndex = 24
-        Me.Label108.Text = "名称"
+        Me.lbNameCaption.AutoSize = True
+        Me.lbNameCaption.BackColor = System.Drawing.Color.Transparent
+        Me.lbNameCaption.Location = New System.Drawing.Point(88, 12)
+        Me.lbNameCaption.Name = "lbNameCaption"
+        Me.lbNameCaption.Size = New System.Drawing.Size(29, 12)
+        Me.lbNameCaption.TabIndex = 24
+        Me.lbNameCaption.Text = "名称"
         '
-        'Label107
+        'lbVerCaption
         '
-        Me.Label107.AutoSize = True
-        Me.Label107.BackColor = System.Drawing.Color.Transparent
-        Me.Label107.Location = New System.Drawing.Point(88, 35)
-        Me.Label107.Name = "Label107"
-        Me.Label107.Size = New System.Drawing.Size(29, 12)
-        Me.Label107.TabIndex = 23
-        Me.Label107.Text = "版本"
+        Me.lbVerCaption.AutoSize = True
+        Me.lbVerCaption.BackColor = System.Drawing.Color.Transparent
+        Me.lbVerCaption.Location = New System.Drawing.Point(88, 35)
+        Me.lbVerCaption.Name = "lbVerCaption"
+        Me.lbVerCaption.Size = New System.Drawing.Size(29, 12)
+        Me.lbVerCaption.TabIndex = 23
+        Me.lbVerCaption.Text = "版本"
         '
         'PictureBox1
         '
@@ -145,9 +145,9 @@ Partial Class AboutForm
         Me.ClientSize = New System.Drawing.Size(370, 164)
         Me.Controls.Add(Me.lbAppWebsite)
         Me.Controls.Add(Me.lbAppContact)
-        Me.Controls.Add(Me.Label109)
-        Me.Controls.Add(Me.Label108)
-        Me.Controls.Add(Me.Label107)
+        Me.Controls.Add(Me.lbDateCaption)
+        Me.Controls.Add(Me.lbNameCaption)
+        Me.Controls.Add(Me.lbVerCaption)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.lbAppDate)
         Me.Controls.Add(Me.lbAppVer)
@@ -162,9 +162,9 @@ Partial Class AboutForm
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Label109 As System.Windows.Forms.Label
-    Friend WithEvents Label108 As System.Windows.Forms.Label
-    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents lbDateCaption As System.Windows.Forms.Label
+    Friend WithEvents lbNameCaption As System.Windows.Forms.Label
+    Friend WithEvents lbVerCaption As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents lbAppDate As System.Windows.Forms.Label
     Friend WithEvents lbAppVer As System.Windows.Forms.Label
